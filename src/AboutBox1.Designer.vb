@@ -1,0 +1,65 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AboutBox1
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+    Me.LabelProductName = New System.Windows.Forms.Label
+    Me.LabelVersion = New System.Windows.Forms.Label
+    Me.LabelDescription = New System.Windows.Forms.Label
+    Me.OKButton = New System.Windows.Forms.Button
+    Me.SuspendLayout()
+    '
+    'LabelProductName
+    '
+    Me.LabelProductName.Location = New System.Drawing.Point(12, 12)
+    Me.LabelProductName.Name = "LabelProductName"
+    Me.LabelProductName.Size = New System.Drawing.Size(296, 17)
+    Me.LabelProductName.TabIndex = 0
+    '
+    'LabelVersion
+    '
+    Me.LabelVersion.Location = New System.Drawing.Point(12, 35)
+    Me.LabelVersion.Name = "LabelVersion"
+    Me.LabelVersion.Size = New System.Drawing.Size(296, 17)
+    Me.LabelVersion.TabIndex = 1
+    '
+    'LabelDescription
+    '
+    Me.LabelDescription.Location = New System.Drawing.Point(12, 58)
+    Me.LabelDescription.Name = "LabelDescription"
+    Me.LabelDescription.Size = New System.Drawing.Size(296, 34)
+    Me.LabelDescription.TabIndex = 2
+    '
+    'OKButton
+    '
+    Me.OKButton.Location = New System.Drawing.Point(233, 98)
+    Me.OKButton.Name = "OKButton"
+    Me.OKButton.Size = New System.Drawing.Size(75, 23)
+    Me.OKButton.TabIndex = 3
+    Me.OKButton.Text = "OK"
+    '
+    'AboutBox1
+    '
+    Me.AcceptButton = Me.OKButton
+    Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.ClientSize = New System.Drawing.Size(320, 133)
+    Me.Controls.Add(Me.LabelProductName)
+    Me.Controls.Add(Me.LabelVersion)
+    Me.Controls.Add(Me.LabelDescription)
+    Me.Controls.Add(Me.OKButton)
+    Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+    Me.MaximizeBox = False
+    Me.MinimizeBox = False
+    Me.Name = "AboutBox1"
+    Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+    Me.Text = "About"
+    Me.ResumeLayout(False)
+
+  End Sub
+  Friend WithEvents LabelProductName As System.Windows.Forms.Label
+  Friend WithEvents LabelVersion As System.Windows.Forms.Label
+  Friend WithEvents LabelDescription As System.Windows.Forms.Label
+  Friend WithEvents OKButton As System.Windows.Forms.Button
+End Class
