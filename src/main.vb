@@ -16,9 +16,8 @@ Public Class main
   End Sub
 
   Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
-    ' These are screen coordinates, so the menu opens at the same spot on screen wherever the
-    ' window has been moved.
-    ContextMenuStrip1.Show(442, 376)
+    ' The menu opens at the pointer, on the clicked picture, wherever the window has been moved.
+    ContextMenuStrip1.Show(Cursor.Position)
   End Sub
 
   Private Sub ReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportToolStripMenuItem.Click

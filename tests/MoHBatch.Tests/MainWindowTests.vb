@@ -164,8 +164,10 @@ Public Class MainWindowTests
     WaitFor("^Version [0-9]")
     Xdo("key", "Return")
     Assert.False(Shown("^About"))
+    ' Moved, the menu still opens on the picture: About is clicked just below the pointer.
+    Xdo("windowmove", window, "20", "20")
     Click(282, 259)
-    Xdo("key", "Down", "Down", "Return")
+    Xdo("mousemove_relative", "60", "41", "click", "1")
     WaitFor("^About MoH Batch$")
   End Sub
 
