@@ -52,13 +52,12 @@ Public Class main
     svfile.Filter = "Batch File (*.bat)|*.bat|DOS Command File (*.cmd)|*.cmd"
     MsgBox("Make sure:" + ControlChars.Cr + ControlChars.Cr + "...you have deleted the first bit of the directory in both the game directory and config directory!" + ControlChars.Cr + "...the config is in the game directory!" + ControlChars.Cr + "...you save this file in the game directory aswell!!!" + ControlChars.Cr + ControlChars.Cr + "If those steps arent followed, this will not work!", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Make sure...")
     If svfile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-      Dim filename = svfile.FileName
       Dim FSO As Object
       Dim ts As Object
       FSO = CreateObject("Scripting.FileSystemObject")
       ' Mode 2 opens the file for writing and True creates it if missing, so an existing batch
       ' file of the same name is overwritten.
-      ts = FSO.OpenTextFile(filename & "", 2, True)
+      ts = FSO.OpenTextFile(svfile.FileName, 2, True)
       ts.writeline("@echo off")
       ts.WriteLine("echo This batch file was created with MoH Batch")
       ts.writeline("echo Simply start your server through the game that will open and your config and settings shall be applied!")
